@@ -1,6 +1,10 @@
 Imports System.Configuration
 Imports System.Drawing
 Imports System.Reflection
+Imports System.Windows.Forms
+
+' My.Application vit sur un seul fil : tous les tests passent sur le même.
+<Assembly: CollectionBehavior(MaxParallelThreads:=1)>
 
 Public Class ProgrammeTests
 
@@ -21,6 +25,49 @@ Public Class ProgrammeTests
         For Each propriete In images
             Assert.NotNull(propriete.GetValue(Nothing))
         Next
+    End Sub
+
+    ' Lance le programme par My.Application.Run, ferme sa fenêtre principale dès qu'elle est ouverte et la rend.
+    ' Enregistre indique si My.Settings a été enregistré à la sortie.
+    Private Shared Function LancerPuisFermer(ByRef enregistre As Boolean) As Form
+        Dim sauvegarde = False
+        Dim surSauvegarde As SettingsSavingEventHandler = Sub() sauvegarde = True
+        AddHandler My.Settings.SettingsSaving, surSauvegarde
+        Dim fenetre As Form = Nothing
+        Dim fermer As EventHandler = Nothing
+        fermer = Sub()
+                     RemoveHandler Application.Idle, fermer
+                     fenetre = My.Application.OpenForms(0)
+                     fenetre.Close()
+                 End Sub
+        AddHandler Application.Idle, fermer
+        My.Application.Run(New String() {})
+        RemoveHandler My.Settings.SettingsSaving, surSauvegarde
+        enregistre = sauvegarde
+        Return fenetre
+    End Function
+
+    ' My.Application ouvre la fenêtre principale avec son image de fond ; à sa fermeture, My.Settings est enregistré.
+    <Fact>
+    Public Sub LeProgrammeOuvreSaFenetreEtEnregistreLesParametresEnSortant()
+        Dim enregistre = False
+        Dim fenetre = LancerPuisFermer(enregistre)
+        Assert.IsType(Of Form1)(fenetre)
+        Assert.NotNull(fenetre.BackgroundImage)
+        Assert.True(enregistre)
+    End Sub
+
+    ' Sans SaveMySettingsOnExit, la sortie n'enregistre pas My.Settings.
+    <Fact>
+    Public Sub SansSaveMySettingsOnExitLaSortieNEnregistreRien()
+        Dim enregistre = True
+        My.Application.SaveMySettingsOnExit = False
+        Try
+            LancerPuisFermer(enregistre)
+        Finally
+            My.Application.SaveMySettingsOnExit = True
+        End Try
+        Assert.False(enregistre)
     End Sub
 
 End Class
