@@ -1,8 +1,3 @@
-Imports System.Configuration
-Imports System.Drawing
-Imports System.Reflection
-Imports System.Windows.Forms
-
 ' My.Application vit sur un seul fil : tous les tests passent sur le même.
 <Assembly: CollectionBehavior(MaxParallelThreads:=1)>
 
@@ -27,9 +22,9 @@ Public Class ProgrammeTests
         Next
     End Sub
 
-    ' Lance le programme par My.Application.Run, ferme sa fenêtre principale dès qu'elle est ouverte et la rend.
-    ' Enregistre indique si My.Settings a été enregistré à la sortie.
-    Private Shared Function LancerPuisFermer(ByRef enregistre As Boolean) As Form
+    ' Lance le programme par My.Application.Run et ferme sa fenêtre principale dès qu'elle est ouverte ;
+    ' rend cette fenêtre, et si My.Settings a été enregistré à la sortie.
+    Private Shared Function LancerPuisFermer() As (Fenetre As Form, Enregistre As Boolean)
         Dim sauvegarde = False
         Dim surSauvegarde As SettingsSavingEventHandler = Sub() sauvegarde = True
         AddHandler My.Settings.SettingsSaving, surSauvegarde
@@ -43,31 +38,27 @@ Public Class ProgrammeTests
         AddHandler Application.Idle, fermer
         My.Application.Run(New String() {})
         RemoveHandler My.Settings.SettingsSaving, surSauvegarde
-        enregistre = sauvegarde
-        Return fenetre
+        Return (fenetre, sauvegarde)
     End Function
 
     ' My.Application ouvre la fenêtre principale avec son image de fond ; à sa fermeture, My.Settings est enregistré.
     <Fact>
     Public Sub LeProgrammeOuvreSaFenetreEtEnregistreLesParametresEnSortant()
-        Dim enregistre = False
-        Dim fenetre = LancerPuisFermer(enregistre)
-        Assert.IsType(Of Form1)(fenetre)
-        Assert.NotNull(fenetre.BackgroundImage)
-        Assert.True(enregistre)
+        Dim sortie = LancerPuisFermer()
+        Assert.IsType(Of Form1)(sortie.Fenetre)
+        Assert.NotNull(sortie.Fenetre.BackgroundImage)
+        Assert.True(sortie.Enregistre)
     End Sub
 
     ' Sans SaveMySettingsOnExit, la sortie n'enregistre pas My.Settings.
     <Fact>
     Public Sub SansSaveMySettingsOnExitLaSortieNEnregistreRien()
-        Dim enregistre = True
         My.Application.SaveMySettingsOnExit = False
         Try
-            LancerPuisFermer(enregistre)
+            Assert.False(LancerPuisFermer().Enregistre)
         Finally
             My.Application.SaveMySettingsOnExit = True
         End Try
-        Assert.False(enregistre)
     End Sub
 
 End Class
